@@ -1,0 +1,61 @@
+Partial Class GateMan_I_Patch_Editor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cbbCOMPorts As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents tbLev0 As System.Windows.Forms.TrackBar
+    Friend WithEvents btnUpdate As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblLev0 As System.Windows.Forms.Label
+    Friend WithEvents tbLev3 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblLev3 As System.Windows.Forms.Label
+    Friend WithEvents tbLev2 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblLev2 As System.Windows.Forms.Label
+    Friend WithEvents tbLev1 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblLev1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents tbNoiseMod3 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblNoiseMod3 As System.Windows.Forms.Label
+    Friend WithEvents tbNoiseMod2 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblNoiseMod2 As System.Windows.Forms.Label
+    Friend WithEvents tbNoiseMod1 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblNoiseMod1 As System.Windows.Forms.Label
+    Friend WithEvents tbNoiseMod0 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblNoiseMod0 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents tbPortTime3 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblPortTime3 As System.Windows.Forms.Label
+    Friend WithEvents tbPortTime2 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblPortTime2 As System.Windows.Forms.Label
+    Friend WithEvents tbPortTime1 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblPortTime1 As System.Windows.Forms.Label
+    Friend WithEvents tbPortTime0 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblPortTime0 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents tbFineTune3 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblFineTune3 As System.Windows.Forms.Label
+    Friend WithEvents tbFineTune2 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblFineTune2 As System.Windows.Forms.Label
+    Friend WithEvents tbFineTune1 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblFineTune1 As System.Windows.Forms.Label
+    Friend WithEvents tbFineTune0 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblFineTune0 As System.Windows.Forms.Label
+    Friend WithEvents txtCrsTune3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCrsTune2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCrsTune1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCrsTune0 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cbbPWMConfig3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbPWMConfig2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbPWMConfig1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbPWMConfig0 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbbNoiseBW3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNoiseBW2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNoiseBW1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNoiseBW0 As System.Windows.Forms.ComboBox
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class GateMan_I_Patch_Editor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbbNCFadsrR As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNCFadsrS As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNCFadsrD As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNCFadsrA As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNCFadsrMINval As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents cbbNCFadsrPKval As System.Windows.Forms.ComboBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents cbbNCFadsrSUSmodSRC As System.Windows.Forms.ComboBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents cbbNCFadsrPKmodSRC As System.Windows.Forms.ComboBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents pnlNCFadsr As System.Windows.Forms.Panel
+    Friend WithEvents pnlNCAadsr As System.Windows.Forms.Panel
+    Friend WithEvents cbbNCAadsrSUSmodSRC As System.Windows.Forms.ComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents cbbNCAadsrPKmodSRC As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents cbbNCAadsrMINval As System.Windows.Forms.ComboBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents cbbNCAadsrPKval As System.Windows.Forms.ComboBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents cbbNCAadsrR As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNCAadsrS As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNCAadsrD As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbNCAadsrA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents cbbAMPLIFIER As System.Windows.Forms.ComboBox
+    Friend WithEvents cbbTRANSPOSE As System.Windows.Forms.ComboBox
+    Friend WithEvents lblGAIN As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents status As System.Windows.Forms.Label
+    Friend WithEvents dudWaveform0 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents dudWaveform3 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents dudWaveform2 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents dudWaveform1 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents dudPWMsrc3 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents dudPWMsrc2 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents dudPWMsrc1 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents dudPWMsrc0 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents btnSAVE As System.Windows.Forms.Button
+End Class
