@@ -114,7 +114,7 @@ Partial Public Class GateMan_I_Patch_Editor
         unit = 0
         ' The message starts with the 0xF0 system-exclusive start byte, then the manufacturer,
         ' model and unit bytes. Chr maps each value through the system ANSI code page, and Connect
-        ' sets Encoding.Default, so each character goes out as the same single byte.
+        ' sets ISO-8859-1, so each character 0-255 goes out as the same single byte.
         header = Chr(&HF0) & Chr(mfrID) & Chr(model) & Chr(unit)
     End Sub
 
@@ -135,6 +135,7 @@ Partial Public Class GateMan_I_Patch_Editor
 
         Catch ex As Exception
             MsgBox("ERROR" + vbCrLf + ex.ToString)
+            btnUpdate.Enabled = True
         End Try
     End Sub
     Private Sub Disconnect()
@@ -162,7 +163,7 @@ Partial Public Class GateMan_I_Patch_Editor
                 .Parity = IO.Ports.Parity.None
                 .DataBits = 8
                 .StopBits = IO.Ports.StopBits.One
-                .Encoding = System.Text.Encoding.Default
+                .Encoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
             End With
             serialPort.Open()
 
