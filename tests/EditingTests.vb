@@ -6,10 +6,10 @@ Public Class EditingTests
     Public Sub SliderShowsItsValue()
         Using editor = ShowEditor()
             editor.tbLev0.Value = 16383
-            RaiseEvent_(editor.tbLev0, "OnScroll", EventArgs.Empty)
+            RaiseControlEvent(editor.tbLev0, "OnScroll", EventArgs.Empty)
             Assert.Equal("16383", editor.lblLev0.Text)
             editor.tbFineTune2.Value = -4095
-            RaiseEvent_(editor.tbFineTune2, "OnScroll", EventArgs.Empty)
+            RaiseControlEvent(editor.tbFineTune2, "OnScroll", EventArgs.Empty)
             Assert.Equal("-4095", editor.lblFineTune2.Text)
         End Using
     End Sub
@@ -72,7 +72,7 @@ Public Class EditingTests
             editor.dudPWMsrc2.SelectedIndex = 0
             Assert.True(editor.cbbPWMConfig2.Enabled)
             editor.cbbPWMConfig2.Text = "200"
-            RaiseEvent_(editor.cbbPWMConfig2, "OnValidating", New CancelEventArgs())
+            RaiseControlEvent(editor.cbbPWMConfig2, "OnValidating", New CancelEventArgs())
             Assert.Equal("127", editor.cbbPWMConfig2.Text)
         End Using
     End Sub
@@ -81,10 +81,10 @@ Public Class EditingTests
     Public Sub NoiseBandwidthIsClampedOnLeave()
         Using editor = ShowEditor()
             editor.cbbNoiseBW3.Text = "40"
-            RaiseEvent_(editor.cbbNoiseBW3, "OnValidating", New CancelEventArgs())
+            RaiseControlEvent(editor.cbbNoiseBW3, "OnValidating", New CancelEventArgs())
             Assert.Equal("31", editor.cbbNoiseBW3.Text)
             editor.cbbNoiseBW3.Text = "-3"
-            RaiseEvent_(editor.cbbNoiseBW3, "OnValidating", New CancelEventArgs())
+            RaiseControlEvent(editor.cbbNoiseBW3, "OnValidating", New CancelEventArgs())
             Assert.Equal("0", editor.cbbNoiseBW3.Text)
         End Using
     End Sub

@@ -22,7 +22,7 @@ Module EditorTestHelpers
     ''' Calls a protected On... method of a control, such as OnScroll or OnValidating, as the
     ''' control does when the user acts on it.
     ''' </summary>
-    Sub RaiseEvent_(ByVal target As Object, ByVal onMethod As String, ByVal args As EventArgs)
+    Sub RaiseControlEvent(ByVal target As Object, ByVal onMethod As String, ByVal args As EventArgs)
         target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {args})
     End Sub
 
