@@ -199,6 +199,8 @@ Partial Public Class GateMan_I_Patch_Editor
         cbbNCFadsrR.Text = (b * 128 + c).ToString
         b = st.ReadByte
         c = st.ReadByte
+        ' MINIMUM is cleared first, so PEAK is checked against the file's MINIMUM when it is set.
+        cbbNCFadsrMINval.Text = ""
         cbbNCFadsrPKval.Text = (b * 128 + c).ToString
         b = st.ReadByte
         c = st.ReadByte
