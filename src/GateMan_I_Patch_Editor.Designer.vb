@@ -885,7 +885,7 @@ Partial Class GateMan_I_Patch_Editor
         'cbbNCFadsrSUSmodSRC
         '
         Me.cbbNCFadsrSUSmodSRC.FormattingEnabled = True
-        Me.cbbNCFadsrSUSmodSRC.Items.AddRange(New Object() {"Config Val", "Config Val", "Velocity", "Mod Wheel"})
+        Me.cbbNCFadsrSUSmodSRC.Items.AddRange(New Object() {"Config Val", "Chan Press", "Velocity", "Mod Wheel"})
         Me.cbbNCFadsrSUSmodSRC.Location = New System.Drawing.Point(109, 208)
         Me.cbbNCFadsrSUSmodSRC.Name = "cbbNCFadsrSUSmodSRC"
         Me.cbbNCFadsrSUSmodSRC.Size = New System.Drawing.Size(87, 21)
@@ -904,7 +904,7 @@ Partial Class GateMan_I_Patch_Editor
         'cbbNCFadsrPKmodSRC
         '
         Me.cbbNCFadsrPKmodSRC.FormattingEnabled = True
-        Me.cbbNCFadsrPKmodSRC.Items.AddRange(New Object() {"Config Val", "Config Val", "Velocity", "Mod Wheel"})
+        Me.cbbNCFadsrPKmodSRC.Items.AddRange(New Object() {"Config Val", "Chan Press", "Velocity", "Mod Wheel"})
         Me.cbbNCFadsrPKmodSRC.Location = New System.Drawing.Point(109, 181)
         Me.cbbNCFadsrPKmodSRC.Name = "cbbNCFadsrPKmodSRC"
         Me.cbbNCFadsrPKmodSRC.Size = New System.Drawing.Size(87, 21)
@@ -1076,7 +1076,7 @@ Partial Class GateMan_I_Patch_Editor
         'cbbNCAadsrSUSmodSRC
         '
         Me.cbbNCAadsrSUSmodSRC.FormattingEnabled = True
-        Me.cbbNCAadsrSUSmodSRC.Items.AddRange(New Object() {"Config Val", "Config Val", "Velocity", "Mod Wheel"})
+        Me.cbbNCAadsrSUSmodSRC.Items.AddRange(New Object() {"Config Val", "Chan Press", "Velocity", "Mod Wheel"})
         Me.cbbNCAadsrSUSmodSRC.Location = New System.Drawing.Point(109, 206)
         Me.cbbNCAadsrSUSmodSRC.Name = "cbbNCAadsrSUSmodSRC"
         Me.cbbNCAadsrSUSmodSRC.Size = New System.Drawing.Size(87, 21)
@@ -1095,7 +1095,7 @@ Partial Class GateMan_I_Patch_Editor
         'cbbNCAadsrPKmodSRC
         '
         Me.cbbNCAadsrPKmodSRC.FormattingEnabled = True
-        Me.cbbNCAadsrPKmodSRC.Items.AddRange(New Object() {"Config Val", "Config Val", "Velocity", "Mod Wheel"})
+        Me.cbbNCAadsrPKmodSRC.Items.AddRange(New Object() {"Config Val", "Chan Press", "Velocity", "Mod Wheel"})
         Me.cbbNCAadsrPKmodSRC.Location = New System.Drawing.Point(109, 179)
         Me.cbbNCAadsrPKmodSRC.Name = "cbbNCAadsrPKmodSRC"
         Me.cbbNCAadsrPKmodSRC.Size = New System.Drawing.Size(87, 21)

@@ -16,6 +16,9 @@ Public Class StartTests
             Assert.Equal("2000", editor.cbbNCAadsrR.Text)
             Assert.Equal(0, editor.dudPWMsrc1.SelectedIndex)
             Assert.Equal("TRI", editor.dudWaveform3.Text)
+            For Each source In {editor.cbbNCFadsrPKmodSRC, editor.cbbNCFadsrSUSmodSRC, editor.cbbNCAadsrPKmodSRC, editor.cbbNCAadsrSUSmodSRC}
+                Assert.Equal(New Object() {"Config Val", "Chan Press", "Velocity", "Mod Wheel"}, source.Items.Cast(Of Object)())
+            Next
         End Using
     End Sub
 
