@@ -329,7 +329,7 @@ Partial Public Class GateMan_I_Patch_Editor
         Const maxSval As Integer = 3250
         Const AXwAdjust As Double = 0.3
         Const SSwAsjust As Double = 0.1
-        Dim checkVal As Integer
+        Dim checkVal As Double
         ' The pen's color is changed before each segment, so the Blue it is created with only
         ' matters for the third segment.
         Dim pen1 As New Pen(Color.Blue, 3)
@@ -341,7 +341,7 @@ Partial Public Class GateMan_I_Patch_Editor
         With cbbNCFadsrA
             ' checkVal is read before the digit scan. Val stops at the first non-digit, so "12x"
             ' passes the range checks as 12 and is then reset to "0" by the loop.
-            checkVal = CInt(Val(.Text))
+            checkVal = Val(.Text)
             ' Writing .Text here raises this box's TextChanged handler. For A, D, S and R that
             ' handler calls Refresh, so a corrected value schedules another paint with the new
             ' text.
@@ -355,7 +355,7 @@ Partial Public Class GateMan_I_Patch_Editor
         End With
         'D Value
         With cbbNCFadsrD
-            checkVal = CInt(Val(.Text))
+            checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
             If checkVal > maxCFVal Then .Text = "16383"
             For Each c As Char In .Text
@@ -366,7 +366,7 @@ Partial Public Class GateMan_I_Patch_Editor
         End With
         'S Value
         With cbbNCFadsrS
-            checkVal = CInt(Val(.Text))
+            checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
             If checkVal > maxSval Then .Text = "3250"
             For Each c As Char In .Text
@@ -378,7 +378,7 @@ Partial Public Class GateMan_I_Patch_Editor
 
         'R Value
         With cbbNCFadsrR
-            checkVal = CInt(Val(.Text))
+            checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
             If checkVal > maxCFVal Then .Text = "16383"
             For Each c As Char In .Text
@@ -390,7 +390,7 @@ Partial Public Class GateMan_I_Patch_Editor
 
         'MAIN pVAL 
         With cbbNCFadsrPKval
-            checkVal = CInt(Val(.Text))
+            checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
             If checkVal > maxSval Then .Text = "3250"
             For Each c As Char In .Text
@@ -401,7 +401,7 @@ Partial Public Class GateMan_I_Patch_Editor
         End With
         'MAIN MIN VAL
         With cbbNCFadsrMINval
-            checkVal = CInt(Val(.Text))
+            checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
             If checkVal > maxCFVal Then .Text = "16383"
             For Each c As Char In .Text
@@ -475,7 +475,7 @@ Partial Public Class GateMan_I_Patch_Editor
     End Sub
 
     Private Sub cbbNCFadsrPKval_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbbNCFadsrPKval.TextChanged
-        Dim correctedVal As Integer = Val(cbbNCFadsrPKval.Text)
+        Dim correctedVal As Double = Val(cbbNCFadsrPKval.Text)
         ' Peak and minimum together must not exceed 3250. For example, with MIN = 3000 and PK =
         ' 500, PK becomes 250. A MIN above 3250 gives a negative result, which the next line
         ' clamps to 0.
@@ -483,15 +483,15 @@ Partial Public Class GateMan_I_Patch_Editor
         If correctedVal < 0 Then correctedVal = 0
         ' Setting the text inside its own TextChanged handler raises the handler again. On that
         ' pass the sum is already within 3250, so the value stays the same.
-        cbbNCFadsrPKval.Text = correctedVal.ToString
+        cbbNCFadsrPKval.Text = Math.Round(correctedVal).ToString
 
     End Sub
 
     Private Sub cbbNCFadsrPKval_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrPKval.Validating
-        Dim correctedVal As Integer = Val(cbbNCFadsrPKval.Text)
+        Dim correctedVal As Double = Val(cbbNCFadsrPKval.Text)
         If Val(cbbNCFadsrPKval.Text) + Val(cbbNCFadsrMINval.Text) > 3250 Then correctedVal = 3250 - Val(cbbNCFadsrMINval.Text)
         If correctedVal < 0 Then correctedVal = 0
-        cbbNCFadsrPKval.Text = correctedVal.ToString
+        cbbNCFadsrPKval.Text = Math.Round(correctedVal).ToString
         pnlNCFadsr.Refresh()
     End Sub
 
@@ -499,18 +499,18 @@ Partial Public Class GateMan_I_Patch_Editor
     ''' A change to the minimum only ever rewrites the peak box, never the minimum itself.
     ''' </summary>
     Private Sub cbbNCFadsrMINval_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbbNCFadsrMINval.TextChanged
-        Dim correctedVal As Integer = Val(cbbNCFadsrPKval.Text)
+        Dim correctedVal As Double = Val(cbbNCFadsrPKval.Text)
         If Val(cbbNCFadsrPKval.Text) + Val(cbbNCFadsrMINval.Text) > 3250 Then correctedVal = 3250 - Val(cbbNCFadsrMINval.Text)
         If correctedVal < 0 Then correctedVal = 0
-        cbbNCFadsrPKval.Text = correctedVal.ToString
+        cbbNCFadsrPKval.Text = Math.Round(correctedVal).ToString
 
     End Sub
 
     Private Sub cbbNCFadsrMINval_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrMINval.Validating
-        Dim correctedVal As Integer = Val(cbbNCFadsrPKval.Text)
+        Dim correctedVal As Double = Val(cbbNCFadsrPKval.Text)
         If Val(cbbNCFadsrPKval.Text) + Val(cbbNCFadsrMINval.Text) > 3250 Then correctedVal = 3250 - Val(cbbNCFadsrMINval.Text)
         If correctedVal < 0 Then correctedVal = 0
-        cbbNCFadsrPKval.Text = correctedVal.ToString
+        cbbNCFadsrPKval.Text = Math.Round(correctedVal).ToString
         pnlNCFadsr.Refresh()
     End Sub
 End Class

@@ -8,7 +8,7 @@ Partial Public Class GateMan_I_Patch_Editor
         Dim PanelL As Integer = pnlNCAadsr.Width
 
 
-        Dim A As Integer
+        Dim A As Double
         Dim c As Char
 
         G = e.Graphics
@@ -368,7 +368,7 @@ Partial Public Class GateMan_I_Patch_Editor
     ''' </summary>
     Private Sub cbbNoiseBW0_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNoiseBW0.Validating
         Dim c As Char
-        Dim A As Integer
+        Dim A As Double
         With cbbNoiseBW0
             A = Val(.Text)
             If A < 0 Then .Text = "0"
@@ -381,7 +381,7 @@ Partial Public Class GateMan_I_Patch_Editor
 
     Private Sub cbbNoiseBW1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNoiseBW1.Validating
         Dim c As Char
-        Dim A As Integer
+        Dim A As Double
         With cbbNoiseBW1
             A = Val(.Text)
             If A < 0 Then .Text = "0"
@@ -394,7 +394,7 @@ Partial Public Class GateMan_I_Patch_Editor
 
     Private Sub cbbNoiseBW2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNoiseBW2.Validating
         Dim c As Char
-        Dim A As Integer
+        Dim A As Double
         With cbbNoiseBW2
             A = Val(.Text)
             If A < 0 Then .Text = "0"
@@ -407,7 +407,7 @@ Partial Public Class GateMan_I_Patch_Editor
 
     Private Sub cbbNoiseBW3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNoiseBW3.Validating
         Dim c As Char
-        Dim A As Integer
+        Dim A As Double
         With cbbNoiseBW3
             A = Val(.Text)
             If A < 0 Then .Text = "0"

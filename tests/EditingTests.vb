@@ -32,8 +32,10 @@ Public Class EditingTests
             editor.cbbNCFadsrA.Text = "20000"
             editor.cbbNCFadsrS.Text = "5000"
             editor.cbbNCFadsrR.Text = "1x"
+            editor.cbbNCFadsrD.Text = "99999999999"
             editor.pnlNCFadsr.Refresh()
             Assert.Equal("16383", editor.cbbNCFadsrA.Text)
+            Assert.Equal("16383", editor.cbbNCFadsrD.Text)
             Assert.Equal("3250", editor.cbbNCFadsrS.Text)
             Assert.Equal("0", editor.cbbNCFadsrR.Text)
         End Using
@@ -48,6 +50,11 @@ Public Class EditingTests
             Assert.Equal("250", editor.cbbNCFadsrPKval.Text)
             editor.cbbNCFadsrMINval.Text = "4000"
             Assert.Equal("0", editor.cbbNCFadsrPKval.Text)
+            editor.cbbNCFadsrMINval.Text = "99999999999"
+            Assert.Equal("0", editor.cbbNCFadsrPKval.Text)
+            editor.cbbNCFadsrMINval.Text = "0"
+            editor.cbbNCFadsrPKval.Text = "99999999999"
+            Assert.Equal("3250", editor.cbbNCFadsrPKval.Text)
         End Using
     End Sub
 
@@ -57,7 +64,9 @@ Public Class EditingTests
             editor.cbbNCAadsrS.Text = "20000"
             editor.cbbNCAadsrPKval.Text = "-5"
             editor.cbbNCAadsrD.Text = "abc"
+            editor.cbbNCAadsrA.Text = "99999999999"
             editor.pnlNCAadsr.Refresh()
+            Assert.Equal("16383", editor.cbbNCAadsrA.Text)
             Assert.Equal("16383", editor.cbbNCAadsrS.Text)
             Assert.Equal("0", editor.cbbNCAadsrPKval.Text)
             Assert.Equal("0", editor.cbbNCAadsrD.Text)
@@ -86,6 +95,9 @@ Public Class EditingTests
             editor.cbbNoiseBW3.Text = "-3"
             RaiseControlEvent(editor.cbbNoiseBW3, "OnValidating", New CancelEventArgs())
             Assert.Equal("0", editor.cbbNoiseBW3.Text)
+            editor.cbbNoiseBW3.Text = "99999999999"
+            RaiseControlEvent(editor.cbbNoiseBW3, "OnValidating", New CancelEventArgs())
+            Assert.Equal("31", editor.cbbNoiseBW3.Text)
         End Using
     End Sub
 
