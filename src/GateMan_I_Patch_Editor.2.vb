@@ -134,6 +134,7 @@ Partial Public Class GateMan_I_Patch_Editor
             btnUpdate.Refresh()
 
         Catch ex As Exception
+            Disconnect()
             MsgBox("ERROR" + vbCrLf + ex.ToString)
             btnUpdate.Enabled = True
         End Try
@@ -435,6 +436,7 @@ Partial Public Class GateMan_I_Patch_Editor
         g.DrawLine(pen1, ptC, ptD)
         pen1.Color = Color.Black
         g.DrawLine(pen1, ptD, ptE)
+        pen1.Dispose()
 
 
     End Sub

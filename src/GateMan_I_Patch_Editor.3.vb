@@ -94,6 +94,7 @@ Partial Public Class GateMan_I_Patch_Editor
         G.DrawLine(MyPen, p2, p3)
         MyPen.Color = Color.Black
         G.DrawLine(MyPen, p3, p4)
+        MyPen.Dispose()
 
     End Sub
 

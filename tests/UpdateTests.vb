@@ -1,5 +1,6 @@
 Imports System.Diagnostics
 Imports System.Drawing
+Imports System.Reflection
 Imports System.Threading.Tasks
 
 Public Class UpdateTests
@@ -41,6 +42,17 @@ Public Class UpdateTests
                     Assert.True(reading.Wait(10000), "the synth end did not get 78 messages")
                     Assert.Equal(Color.Lime, editor.btnUpdate.BackColor)
                     Assert.True(editor.btnUpdate.Enabled)
+                    ' A TRANSPOSE above 255 has no single-byte character, so the send fails part way;
+                    ' the timer closes the error's message box.
+                    editor.cbbTRANSPOSE.Text = "300"
+                    Dim closer As New Timer With {.Interval = 300}
+                    AddHandler closer.Tick, Sub() Application.OpenForms.OfType(Of Form)().Where(Function(f) f IsNot editor).ToList().ForEach(Sub(f) f.Close())
+                    closer.Start()
+                    editor.btnUpdate.PerformClick()
+                    closer.Dispose()
+                    Assert.True(editor.btnUpdate.Enabled)
+                    Dim port = editor.GetType().GetProperty("serialPort", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(editor)
+                    Assert.False(port.IsOpen, "the port stays open after a failed send")
                 End Using
             Finally
                 line.Kill()
