@@ -119,30 +119,30 @@ Partial Public Class GateMan_I_Patch_Editor
     ''' Repainting on leave reruns the clamping in the Paint handler, so the typed value is
     ''' corrected when focus moves.
     ''' </summary>
-    Private Sub cbbNCAadsrA_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrA.Validating
+    Private Sub cbbNCAadsrA_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrA.Validating
         pnlNCAadsr.Refresh()
     End Sub
 
-    Private Sub cbbNCAadsrD_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrD.Validating
+    Private Sub cbbNCAadsrD_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrD.Validating
         pnlNCAadsr.Refresh()
     End Sub
 
-    Private Sub cbbNCAadsrS_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrS.Validating
+    Private Sub cbbNCAadsrS_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrS.Validating
         pnlNCAadsr.Refresh()
     End Sub
 
-    Private Sub cbbNCAadsrR_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrR.Validating
+    Private Sub cbbNCAadsrR_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrR.Validating
         pnlNCAadsr.Refresh()
     End Sub
 
     ''' <summary>
     ''' Peak and minimum are not drawn, but repainting still clamps them to 0..16383.
     ''' </summary>
-    Private Sub cbbNCAadsrPKval_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrPKval.Validating
+    Private Sub cbbNCAadsrPKval_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrPKval.Validating
         pnlNCAadsr.Refresh()
     End Sub
 
-    Private Sub cbbNCAadsrMINval_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrMINval.Validating
+    Private Sub cbbNCAadsrMINval_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCAadsrMINval.Validating
         pnlNCAadsr.Refresh()
     End Sub
 
@@ -352,15 +352,15 @@ Partial Public Class GateMan_I_Patch_Editor
         If dudPWMsrc0.Text = dudPWMsrc0.Items(0) Then cbbPWMConfig0.Enabled = True Else cbbPWMConfig0.Enabled = False
     End Sub
 
-    Private Sub cbbPWMsrc1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dudPWMsrc1.TextChanged
+    Private Sub dudPWMsrc1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dudPWMsrc1.TextChanged
         If dudPWMsrc1.Text = dudPWMsrc1.Items(0) Then cbbPWMConfig1.Enabled = True Else cbbPWMConfig1.Enabled = False
     End Sub
 
-    Private Sub cbbPWMsrc2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dudPWMsrc2.TextChanged
+    Private Sub dudPWMsrc2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dudPWMsrc2.TextChanged
         If dudPWMsrc2.Text = dudPWMsrc2.Items(0) Then cbbPWMConfig2.Enabled = True Else cbbPWMConfig2.Enabled = False
     End Sub
 
-    Private Sub cbbPWMsrc3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dudPWMsrc3.TextChanged
+    Private Sub dudPWMsrc3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dudPWMsrc3.TextChanged
         If dudPWMsrc3.Text = dudPWMsrc3.Items(0) Then cbbPWMConfig3.Enabled = True Else cbbPWMConfig3.Enabled = False
     End Sub
 
@@ -418,7 +418,7 @@ Partial Public Class GateMan_I_Patch_Editor
             Next
         End With
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSAVE.Click
+    Private Sub btnSAVE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSAVE.Click
 
         With SaveFileDialog1
             .Title = "Save Patch"

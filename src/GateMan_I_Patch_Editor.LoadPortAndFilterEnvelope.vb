@@ -3,7 +3,7 @@ Partial Public Class GateMan_I_Patch_Editor
 
     ' **! FORM LOAD EVENT HERE !**
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub GateMan_I_Patch_Editor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = Me.Text & " ver. " & Version
 
 
@@ -458,21 +458,21 @@ Partial Public Class GateMan_I_Patch_Editor
     End Sub
 
 
-    Private Sub cbbNCFadsrA_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrA.Validating
+    Private Sub cbbNCFadsrA_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrA.Validating
         pnlNCFadsr.Refresh()
 
 
     End Sub
 
-    Private Sub cbbNCFadsrD_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrD.Validating
+    Private Sub cbbNCFadsrD_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrD.Validating
         pnlNCFadsr.Refresh()
     End Sub
 
-    Private Sub cbbNCFadsrS_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrS.Validating
+    Private Sub cbbNCFadsrS_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrS.Validating
         pnlNCFadsr.Refresh()
     End Sub
 
-    Private Sub cbbNCFadsrR_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrR.Validating
+    Private Sub cbbNCFadsrR_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrR.Validating
         pnlNCFadsr.Refresh()
     End Sub
 
@@ -489,7 +489,7 @@ Partial Public Class GateMan_I_Patch_Editor
 
     End Sub
 
-    Private Sub cbbNCFadsrPKval_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrPKval.Validating
+    Private Sub cbbNCFadsrPKval_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrPKval.Validating
         Dim correctedVal As Double = Val(cbbNCFadsrPKval.Text)
         If Val(cbbNCFadsrPKval.Text) + Val(cbbNCFadsrMINval.Text) > 3250 Then correctedVal = 3250 - Val(cbbNCFadsrMINval.Text)
         If correctedVal < 0 Then correctedVal = 0
@@ -508,7 +508,7 @@ Partial Public Class GateMan_I_Patch_Editor
 
     End Sub
 
-    Private Sub cbbNCFadsrMINval_Validating1(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrMINval.Validating
+    Private Sub cbbNCFadsrMINval_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNCFadsrMINval.Validating
         Dim correctedVal As Double = Val(cbbNCFadsrPKval.Text)
         If Val(cbbNCFadsrPKval.Text) + Val(cbbNCFadsrMINval.Text) > 3250 Then correctedVal = 3250 - Val(cbbNCFadsrMINval.Text)
         If correctedVal < 0 Then correctedVal = 0

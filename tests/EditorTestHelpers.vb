@@ -9,7 +9,7 @@ Imports System.Reflection
 Module EditorTestHelpers
 
     ''' <summary>
-    ''' Shows a new editor, so Form1_Load runs as at the program's start.
+    ''' Shows a new editor, so GateMan_I_Patch_Editor_Load runs as at the program's start.
     ''' </summary>
     Function ShowEditor() As GateMan_I_Patch_Editor.GateMan_I_Patch_Editor
         Dim editor As New GateMan_I_Patch_Editor.GateMan_I_Patch_Editor()
