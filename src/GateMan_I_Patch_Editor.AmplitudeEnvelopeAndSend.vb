@@ -5,10 +5,10 @@ Partial Public Class GateMan_I_Patch_Editor
         Dim G As Graphics
         Dim MyPen As Pen
         Dim PanelH As Integer = pnlNCAadsr.Height
-        Dim PanelL As Integer = pnlNCAadsr.Width
+        Dim PanelW As Integer = pnlNCAadsr.Width
 
 
-        Dim A As Double
+        Dim checkVal As Double
         Dim c As Char
 
         G = e.Graphics
@@ -18,54 +18,54 @@ Partial Public Class GateMan_I_Patch_Editor
         ' digits are checked. Any non-digit, including a minus sign or a decimal point, resets the
         ' box to "0". Empty text reads as 0.
         With cbbNCAadsrA
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 16383 Then .Text = "16383"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 16383 Then .Text = "16383"
             For Each c In .Text
                 If c > "9" Or c < "0" Then .Text = "0"
             Next
         End With
 
         With cbbNCAadsrD
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 16383 Then .Text = "16383"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 16383 Then .Text = "16383"
             For Each c In .Text
                 If c > "9" Or c < "0" Then .Text = "0"
             Next
         End With
 
         With cbbNCAadsrS
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 16383 Then .Text = "16383"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 16383 Then .Text = "16383"
             For Each c In .Text
                 If c > "9" Or c < "0" Then .Text = "0"
             Next
         End With
 
         With cbbNCAadsrR
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 16383 Then .Text = "16383"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 16383 Then .Text = "16383"
             For Each c In .Text
                 If c > "9" Or c < "0" Then .Text = "0"
             Next
         End With
 
         With cbbNCAadsrPKval
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 16383 Then .Text = "16383"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 16383 Then .Text = "16383"
             For Each c In .Text
                 If c > "9" Or c < "0" Then .Text = "0"
             Next
         End With
 
         With cbbNCAadsrMINval
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 16383 Then .Text = "16383"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 16383 Then .Text = "16383"
             For Each c In .Text
                 If c > "9" Or c < "0" Then .Text = "0"
             Next
@@ -78,12 +78,12 @@ Partial Public Class GateMan_I_Patch_Editor
         Dim p0 As Point = New Point(0, PanelH)
         ' The attack always peaks at the top edge, y = 0. The doubles are narrowed to Integer when
         ' each Point is built.
-        Dim p1 As Point = New Point(PanelL * 0.3 * ((16383 - Val(cbbNCAadsrA.Text)) / 16383), 0)
+        Dim p1 As Point = New Point(PanelW * 0.3 * ((16383 - Val(cbbNCAadsrA.Text)) / 16383), 0)
         ' Sustain 16383 sits at the top and sustain 0 at the bottom. For example, with a height of
         ' 100 and sustain 8192, the level is near y = 50.
-        Dim p2 As Point = New Point((p1.X + PanelL * 0.3 * ((16383 - Val(cbbNCAadsrD.Text)) / 16383)), ((16383 - Val(cbbNCAadsrS.Text)) / 16383 * PanelH))
-        Dim p3 As Point = New Point(p2.X + PanelL * 0.1, ((16383 - Val(cbbNCAadsrS.Text)) / 16383 * PanelH))
-        Dim p4 As Point = New Point((p3.X + PanelL * 0.3 * ((16383 - Val(cbbNCAadsrR.Text)) / 16383)), PanelH)
+        Dim p2 As Point = New Point((p1.X + PanelW * 0.3 * ((16383 - Val(cbbNCAadsrD.Text)) / 16383)), ((16383 - Val(cbbNCAadsrS.Text)) / 16383 * PanelH))
+        Dim p3 As Point = New Point(p2.X + PanelW * 0.1, ((16383 - Val(cbbNCAadsrS.Text)) / 16383 * PanelH))
+        Dim p4 As Point = New Point((p3.X + PanelW * 0.3 * ((16383 - Val(cbbNCAadsrR.Text)) / 16383)), PanelH)
 
         ' Green is attack, red is decay, blue is sustain and black is release.
         MyPen.Color = Color.Green
@@ -369,11 +369,11 @@ Partial Public Class GateMan_I_Patch_Editor
     ''' </summary>
     Private Sub cbbNoiseBW0_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNoiseBW0.Validating
         Dim c As Char
-        Dim A As Double
+        Dim checkVal As Double
         With cbbNoiseBW0
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 31 Then .Text = "31"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 31 Then .Text = "31"
             For Each c In .Text
                 If c < "0" Or c > "9" Then .Text = "0"
             Next
@@ -382,11 +382,11 @@ Partial Public Class GateMan_I_Patch_Editor
 
     Private Sub cbbNoiseBW1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNoiseBW1.Validating
         Dim c As Char
-        Dim A As Double
+        Dim checkVal As Double
         With cbbNoiseBW1
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 31 Then .Text = "31"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 31 Then .Text = "31"
             For Each c In .Text
                 If c < "0" Or c > "9" Then .Text = "0"
             Next
@@ -395,11 +395,11 @@ Partial Public Class GateMan_I_Patch_Editor
 
     Private Sub cbbNoiseBW2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNoiseBW2.Validating
         Dim c As Char
-        Dim A As Double
+        Dim checkVal As Double
         With cbbNoiseBW2
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 31 Then .Text = "31"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 31 Then .Text = "31"
             For Each c In .Text
                 If c < "0" Or c > "9" Then .Text = "0"
             Next
@@ -408,11 +408,11 @@ Partial Public Class GateMan_I_Patch_Editor
 
     Private Sub cbbNoiseBW3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbbNoiseBW3.Validating
         Dim c As Char
-        Dim A As Double
+        Dim checkVal As Double
         With cbbNoiseBW3
-            A = Val(.Text)
-            If A < 0 Then .Text = "0"
-            If A > 31 Then .Text = "31"
+            checkVal = Val(.Text)
+            If checkVal < 0 Then .Text = "0"
+            If checkVal > 31 Then .Text = "31"
             For Each c In .Text
                 If c < "0" Or c > "9" Then .Text = "0"
             Next

@@ -329,7 +329,7 @@ Partial Public Class GateMan_I_Patch_Editor
         Const maxCFVal As Integer = 16383
         Const maxSval As Integer = 3250
         Const AXwAdjust As Double = 0.3
-        Const SSwAsjust As Double = 0.1
+        Const SSwAdjust As Double = 0.1
         Dim checkVal As Double
         ' The pen's color is changed before each segment, so the Blue it is created with only
         ' matters for the third segment.
@@ -424,7 +424,7 @@ Partial Public Class GateMan_I_Patch_Editor
         Dim ptC As New Point(ptB.X + width * AXwAdjust * (((maxCFVal - Val(cbbNCFadsrD.Text)) / maxCFVal)), (maxSval - Val(cbbNCFadsrS.Text)) / maxSval * height)
         ' The sustain plateau always has a fixed width of 0.1 * width. With A, D and R all 0, the
         ' curve fills exactly 0.3 + 0.3 + 0.1 + 0.3 = 1.0 of the panel width.
-        Dim ptD As New Point(ptC.X + width * SSwAsjust, (maxSval - Val(cbbNCFadsrS.Text)) / maxSval * height)
+        Dim ptD As New Point(ptC.X + width * SSwAdjust, (maxSval - Val(cbbNCFadsrS.Text)) / maxSval * height)
         Dim ptE As New Point(ptD.X + width * AXwAdjust * (((maxCFVal - Val(cbbNCFadsrR.Text)) / maxCFVal)), height)
         'Draw Lines Here
 
