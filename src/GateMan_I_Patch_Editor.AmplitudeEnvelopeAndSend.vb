@@ -278,12 +278,10 @@ Partial Public Class GateMan_I_Patch_Editor
     ''' </summary>
     Function hi(ByVal word As Integer)
         Dim i As Integer
-        Dim j As Double
         i = word And &H3FFF
         i = i And &H3F80  ' 0011 1111 1000 0000 is part of the offset byte
         ' The low 7 bits are already cleared, so this division is exact.
-        j = i / 128
-        Return j
+        Return i / 128
     End Function
 
     ''' <summary>
