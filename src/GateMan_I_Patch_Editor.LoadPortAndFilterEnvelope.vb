@@ -347,7 +347,7 @@ Partial Public Class GateMan_I_Patch_Editor
             ' handler calls Refresh, so a corrected value schedules another paint with the new
             ' text.
             If checkVal < 0 Then .Text = "0"
-            If checkVal > maxCFVal Then .Text = "16383"
+            If checkVal > maxCFVal Then .Text = maxCFVal.ToString
             For Each c As Char In .Text
                 If c > "9" Or c < "0" Then
                     .Text = "0"
@@ -358,7 +358,7 @@ Partial Public Class GateMan_I_Patch_Editor
         With cbbNCFadsrD
             checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
-            If checkVal > maxCFVal Then .Text = "16383"
+            If checkVal > maxCFVal Then .Text = maxCFVal.ToString
             For Each c As Char In .Text
                 If c > "9" Or c < "0" Then
                     .Text = "0"
@@ -369,7 +369,7 @@ Partial Public Class GateMan_I_Patch_Editor
         With cbbNCFadsrS
             checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
-            If checkVal > maxSval Then .Text = "3250"
+            If checkVal > maxSval Then .Text = maxSval.ToString
             For Each c As Char In .Text
                 If c > "9" Or c < "0" Then
                     .Text = "0"
@@ -381,7 +381,7 @@ Partial Public Class GateMan_I_Patch_Editor
         With cbbNCFadsrR
             checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
-            If checkVal > maxCFVal Then .Text = "16383"
+            If checkVal > maxCFVal Then .Text = maxCFVal.ToString
             For Each c As Char In .Text
                 If c > "9" Or c < "0" Then
                     .Text = "0"
@@ -393,7 +393,7 @@ Partial Public Class GateMan_I_Patch_Editor
         With cbbNCFadsrPKval
             checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
-            If checkVal > maxSval Then .Text = "3250"
+            If checkVal > maxSval Then .Text = maxSval.ToString
             For Each c As Char In .Text
                 If c > "9" Or c < "0" Then
                     .Text = "0"
@@ -404,7 +404,7 @@ Partial Public Class GateMan_I_Patch_Editor
         With cbbNCFadsrMINval
             checkVal = Val(.Text)
             If checkVal < 0 Then .Text = "0"
-            If checkVal > maxCFVal Then .Text = "16383"
+            If checkVal > maxCFVal Then .Text = maxCFVal.ToString
             For Each c As Char In .Text
                 If c > "9" Or c < "0" Then
                     .Text = "0"
